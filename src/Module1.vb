@@ -103,7 +103,7 @@ Module Module1
     Function EditLink() As Integer 'Edit selected link
         Form1.ListBox1.Items(Form1.ListBox1.SelectedIndex) = FormAdd.TextBox1.Text
         If FormAdd.TextBox2.Text = "" Then
-            Form1.ListBox2.Items.Add("Няма добавено описание")
+            Form1.ListBox2.Items(Form1.ListBox2.SelectedIndex) = "Няма добавено описание"
         Else
             Form1.ListBox2.Items(Form1.ListBox2.SelectedIndex) = FormAdd.TextBox2.Text
         End If
