@@ -1,4 +1,5 @@
 Public Class FormAddTests
+    Inherits UiTest
 
     ''' <summary>Opens FormAdd with opener, types link and description, saves; returns what the boxes held when it opened.</summary>
     Private Function Fill(opener As Button, link As String, description As String) As String()
@@ -33,9 +34,9 @@ Public Class FormAddTests
     <Fact>
     Sub EditReplacesTheSelectedRow()
         Dim f = StartForm1("www.links-author.example", "Author", "http://a.example", "About a", "http://b.example", "About b")
-        f.ListBox1.SelectedIndex = 1
+        Pick(f, 1)
         Assert.Equal({"http://a.example", "About a"}, Fill(f.Button2, "http://c.example", "Про c"))
-        f.ListBox1.SelectedIndex = 2
+        Pick(f, 2)
         Assert.Equal({"http://b.example", "About b"}, Fill(f.Button2, "www.d.example", ""))
         Dim links = {"www.links-author.example", "http://c.example", "www.d.example"}
         Dim descriptions = {"Author", "Про c", "Няма добавено описание"}
@@ -45,7 +46,7 @@ Public Class FormAddTests
 
         ' The author's link and an empty selection open no dialog.
         For Each index In {0, -1}
-            f.ListBox1.SelectedIndex = index
+            Pick(f, index)
             Assert.Null(Fill(f.Button2, "http://x.example", "x"))
         Next
         Assert.Equal(links, Lines(f.ListBox1))

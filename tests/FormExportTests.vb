@@ -1,4 +1,5 @@
 Public Class FormExportTests
+    Inherits UiTest
 
     <Fact>
     Sub ExportWritesTheFirstSixLinksWithTheChosenLook()

@@ -1,4 +1,5 @@
 Public Class MainWindowTests
+    Inherits UiTest
     Const AuthorsDescription As String = "На моя уеб-сайт ще откриете още полезни програми!"
 
     <Fact>
@@ -28,17 +29,20 @@ Public Class MainWindowTests
     <Fact>
     Sub SelectingALinkShowsItsDescription()
         Dim f = StartForm1("www.links-author.example", "Author", "http://a.example", "About a", "http://b.example", "About b")
-        f.ListBox1.SelectedIndex = 2
-        Assert.Equal("About b", f.TextBox1.Text)
         f.ListBox1.SelectedIndex = 1
         Assert.Equal("About a", f.TextBox1.Text)
+        ' A move refused at the top leaves the lists unsynced until the next click.
+        Pick(f, 0)
+        f.btnUp.PerformClick()
+        Pick(f, 2)
+        Assert.Equal("About b", f.TextBox1.Text)
     End Sub
 
     <Fact>
     Sub DeleteAsksAndRemovesTheLinkWithItsDescription()
         Dim f = StartForm1("www.links-author.example", "Author", "http://a.example", "About a", "http://b.example", "About b")
         Dim seen As New List(Of String)
-        f.ListBox1.SelectedIndex = 1
+        Pick(f, 1)
         AnswerMsgBox("No", seen)
         f.btnDelete.PerformClick()
         Assert.Equal({"Да се изтрие ли линк: http://a.example ?"}, seen)
@@ -54,7 +58,7 @@ Public Class MainWindowTests
         ' The author's link and an empty selection open no box.
         seen.Clear()
         For Each index In {0, -1}
-            f.ListBox1.SelectedIndex = index
+            Pick(f, index)
             AnswerMsgBox("Yes", seen)
             f.btnDelete.PerformClick()
         Next
@@ -68,7 +72,7 @@ Public Class MainWindowTests
         Clipboard.SetText("before")
         f.btnCopyLink.PerformClick()
         Assert.Equal("before", Clipboard.GetText())
-        f.ListBox1.SelectedIndex = 1
+        Pick(f, 1)
         f.btnCopyLink.PerformClick()
         Assert.Equal("http://a.example", Clipboard.GetText())
     End Sub

@@ -5,13 +5,10 @@
 ''' </summary>
 Friend Module Ui
     Public Const DataFile As String = "C:\FavouritesLinks\Links.dat"
-    Private ReadOnly Timers As New List(Of Timer)
+    Friend ReadOnly Timers As New List(Of Timer)
 
     ''' <summary>Starts a new Form1; pairs of link and description are written to Links.dat first.</summary>
     Function StartForm1(ParamArray linksAndDescriptions() As String) As Form1
-        For Each t In Timers : t.Dispose() : Next
-        Timers.Clear()
-        My.Forms.Form1 = Nothing : My.Forms.FormAdd = Nothing : My.Forms.FormSearch = Nothing : My.Forms.FormExport = Nothing
         Directory.SetCurrentDirectory(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName)
         If linksAndDescriptions.Length > 0 Then
             Dim n = linksAndDescriptions.Length \ 2
@@ -50,7 +47,24 @@ Friend Module Ui
                End Sub)
     End Sub
 
+    ''' <summary>Selects row index of ListBox1 as a mouse click does: the selection changes, then Click.</summary>
+    Sub Pick(f As Form1, index As Integer)
+        f.ListBox1.SelectedIndex = index
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ListBox1, {EventArgs.Empty})
+    End Sub
+
     Function Lines(list As ListBox) As String()
         Return list.Items.Cast(Of String)().ToArray()
     End Function
 End Module
+
+''' <summary>Closes the forms and stops the answers of each test, on the thread that made them.</summary>
+Public MustInherit Class UiTest
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each t In Timers : t.Dispose() : Next
+        Timers.Clear()
+        My.Forms.Form1 = Nothing : My.Forms.FormAdd = Nothing : My.Forms.FormSearch = Nothing : My.Forms.FormExport = Nothing
+    End Sub
+End Class
