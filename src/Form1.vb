@@ -28,12 +28,14 @@ Public Class Form1
         ' the rows are being shuffled.
         Action = "Move"
         If ListBox1.SelectedIndex > 0 Then
+            ' The insert pushes the original two rows below SI; Mono's ListBox keeps SelectedIndex
+            ' where it was, so the original is removed by its position.
             Dim SI As Integer = ListBox1.SelectedIndex - 1
             ListBox1.Items.Insert(SI, ListBox1.SelectedItem)
-            ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+            ListBox1.Items.RemoveAt(SI + 2)
             ListBox1.SelectedIndex = SI
             ListBox2.Items.Insert(SI, ListBox2.SelectedItem)
-            ListBox2.Items.RemoveAt(ListBox2.SelectedIndex)
+            ListBox2.Items.RemoveAt(SI + 2)
             ListBox2.SelectedIndex = SI
             SaveLinks()
         End If

@@ -4,6 +4,10 @@ Public Class FormSearch
         Search1()
     End Sub
 
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+
     Private Sub FormSearch_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Resetting SearchCount makes each opening of the dialog start the forward search from the
         ' first link.
