@@ -157,7 +157,7 @@ Module Module1
 
     Function Search2() As Integer 'Намери обратно
         SearchLink = FormSearch.txtSearch.Text
-        For i As Double = SearchCount To 0
+        For i As Double = SearchCount To 0 Step -1
             Dim find As String = Form1.ListBox1.Items(i)
             SearchCount -= 1
             If InStr(find.ToLower, SearchLink.ToLower) Then

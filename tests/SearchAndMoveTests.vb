@@ -18,12 +18,16 @@ Public Class SearchAndMoveTests
                        dialog.Button1.PerformClick()
                        steps.Add(f.ListBox1.SelectedIndex & " " & seen.Count)
                    Next
+                   dialog.Button1.PerformClick()
+                   AnswerMsgBox("OK", seen)
+                   Search2() : Search2()
+                   steps.Add("back " & f.ListBox1.SelectedIndex & " " & seen.Count)
                    dialog.Button2.PerformClick()
                    If dialog.Visible Then steps.Add("still open") : dialog.Close()
                End Sub)
         f.btnSearch.PerformClick()
-        Assert.Equal({"enabled False", "enabled True", "1 0", "3 0", "3 1", "1 1"}, steps)
-        Assert.Equal({"Няма повече резултати!"}, seen)
+        Assert.Equal({"enabled False", "enabled True", "1 0", "3 0", "3 1", "1 1", "back 1 2"}, steps)
+        Assert.Equal({"Няма повече резултати!", "Начало на списъка. Няма повече резултати!"}, seen)
     End Sub
 
     <Fact>
