@@ -28,12 +28,12 @@ Module Module1
 
         'Вземаме елементите от ListBox1
         For i = 0 To Form1.ListBox1.Items.Count - 1
-            SetList &= Form1.ListBox1.Items(i) & Chr(13) & Chr(10)
+            SetList &= Form1.ListBox1.Items(i) & vbCrLf
         Next
 
         'Вземаме елементите от ListBox2
         For i = 0 To Form1.ListBox2.Items.Count - 1
-            Description &= Form1.ListBox2.Items(i) & Chr(13) & Chr(10)
+            Description &= Form1.ListBox2.Items(i) & vbCrLf
         Next
 
         SaveData = elements & vbCrLf
@@ -189,16 +189,16 @@ Module Module1
             Form1.txtOpen.SelectionStart = 0 : Form1.txtOpen.SelectionLength = 7
 
             If Form1.txtOpen.SelectedText = "http://" Or Form1.txtOpen.SelectedText = "https:/" Then
-                ExportData &= i + 1 & ". " & "<a href=" & qu & Form1.ListBox1.Items(i) & qu & " " & "target=" & qu & "_blank" & qu & ">" & Form1.ListBox1.Items(i) & "</a>" & "<br>" & Chr(13) & Chr(10)
+                ExportData &= i + 1 & ". " & "<a href=" & qu & Form1.ListBox1.Items(i) & qu & " " & "target=" & qu & "_blank" & qu & ">" & Form1.ListBox1.Items(i) & "</a>" & "<br>" & vbCrLf
             Else
                 Form1.txtOpen.SelectionStart = 0 : Form1.txtOpen.SelectionLength = 3
                 ' A link with neither prefix gets no anchor line, only its description.
                 If Form1.txtOpen.SelectedText = "www" Then
-                    ExportData &= i + 1 & ". " & "<a href=" & qu & "http://" & Form1.ListBox1.Items(i) & qu & " " & "target=" & qu & "_blank" & qu & ">" & Form1.ListBox1.Items(i) & "</a>" & "<br>" & Chr(13) & Chr(10)
+                    ExportData &= i + 1 & ". " & "<a href=" & qu & "http://" & Form1.ListBox1.Items(i) & qu & " " & "target=" & qu & "_blank" & qu & ">" & Form1.ListBox1.Items(i) & "</a>" & "<br>" & vbCrLf
                 End If
             End If
 
-            ExportData &= "<i>" & Form1.ListBox2.Items(i) & "</i>" & "<br>" & Chr(13) & Chr(10)
+            ExportData &= "<i>" & Form1.ListBox2.Items(i) & "</i>" & "<br>" & vbCrLf
         Next
     End Function
 
