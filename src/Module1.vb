@@ -172,9 +172,7 @@ Module Module1
 
     Function Go() As Integer 'Отваряне на линк
         On Error Resume Next
-        Dim Getlink As String
-        Getlink = Form1.ListBox1.Text
-        Process.Start(Getlink)
+        Process.Start(Form1.ListBox1.Text)
     End Function
 
     Function GetLinks() As Integer
@@ -206,7 +204,7 @@ Module Module1
         ' dateget must be set first, because it goes into both the title and the file name.
         DateTimeSet()
         GetLinks()
-        Dim bodyhtml As String : bodyhtml = ""
+        Dim bodyhtml As String
         Dim FontSize As String : FontSize = FormExport.ComboBox1.Text
         Dim CharSet As String : CharSet = FormExport.ComboBox4.Text
         'Header HTML file
